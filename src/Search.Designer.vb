@@ -35,6 +35,7 @@ Partial Class Search
         '
         'dgvData1
         '
+        Me.dgvData1.AllowUserToAddRows = False
         Me.dgvData1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.dgvData1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvData1.Location = New System.Drawing.Point(10, 12)
