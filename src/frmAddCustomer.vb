@@ -12,11 +12,12 @@ Public Class frmAddCustomer
     Private TermsBuffer As Integer
 
     Private Sub frmAddCustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The form is reused, so each opening starts with empty fields.
+        ' The form is reused, so each opening starts with empty fields and a credit term of 0 days.
         For Each Box In Controls.OfType(Of TextBox)()
             Box.Clear()
         Next
         TermsBuffer = 0
+        txtTerms.Text = "0"
         txtName.Focus()
     End Sub
 

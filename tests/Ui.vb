@@ -32,6 +32,8 @@ Friend Module Ui
                                    End Sub) With {.IsBackground = True}
         UiThread.SetApartmentState(ApartmentState.STA)
         UiThread.Start()
+        ' Forms left to the finalizer fail under Mono, so the program is closed before the end.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Start(Sub() Return)
     End Sub
 
     ReadOnly Property Forms As PaymentTracker.My.MyProject.MyForms
@@ -54,7 +56,10 @@ Friend Module Ui
         Work.Add(Sub()
                      Try
                          Messages.Clear()
-                         Forms.frmPTMain = Nothing
+                         ' Each test starts as a new run of the program, with new forms
+                         For Each Field In GetType(PaymentTracker.My.MyProject.MyForms).GetFields().Where(Function(f) GetType(Form).IsAssignableFrom(f.FieldType))
+                             CType(Field.GetValue(Forms), Form)?.Dispose()
+                         Next
                          Main.DatabasePath = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".sdf")
                          Test()
                          If Steps.Count > 0 Then Throw New Exception(Steps.Count & " expected dialog(s) never shown")
