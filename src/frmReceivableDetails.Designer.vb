@@ -165,7 +165,7 @@ Partial Class frmReceivableDetails
         '
         Me.btnCustomer.Location = New System.Drawing.Point(480, 88)
         Me.btnCustomer.Name = "btnCustomer"
-        Me.btnCustomer.Size = New System.Drawing.Size(40, 30)
+        Me.btnCustomer.Size = New System.Drawing.Size(45, 34)
         Me.btnCustomer.TabIndex = 6
         Me.btnCustomer.Text = "..."
         Me.ToolTip1.SetToolTip(Me.btnCustomer, "Select the customer from the list")
@@ -402,7 +402,7 @@ Partial Class frmReceivableDetails
         '
         Me.btnQdoc.Location = New System.Drawing.Point(890, 83)
         Me.btnQdoc.Name = "btnQdoc"
-        Me.btnQdoc.Size = New System.Drawing.Size(40, 30)
+        Me.btnQdoc.Size = New System.Drawing.Size(45, 34)
         Me.btnQdoc.TabIndex = 35
         Me.btnQdoc.Text = "..."
         Me.ToolTip1.SetToolTip(Me.btnQdoc, "Choose the document file")
@@ -515,7 +515,7 @@ Partial Class frmReceivableDetails
         '
         Me.btnPOdoc.Location = New System.Drawing.Point(890, 323)
         Me.btnPOdoc.Name = "btnPOdoc"
-        Me.btnPOdoc.Size = New System.Drawing.Size(40, 30)
+        Me.btnPOdoc.Size = New System.Drawing.Size(45, 34)
         Me.btnPOdoc.TabIndex = 49
         Me.btnPOdoc.Text = "..."
         Me.ToolTip1.SetToolTip(Me.btnPOdoc, "Choose the document file")
@@ -605,7 +605,7 @@ Partial Class frmReceivableDetails
         '
         Me.btnDOdoc.Location = New System.Drawing.Point(890, 528)
         Me.btnDOdoc.Name = "btnDOdoc"
-        Me.btnDOdoc.Size = New System.Drawing.Size(40, 30)
+        Me.btnDOdoc.Size = New System.Drawing.Size(45, 34)
         Me.btnDOdoc.TabIndex = 60
         Me.btnDOdoc.Text = "..."
         Me.ToolTip1.SetToolTip(Me.btnDOdoc, "Choose the document file")
@@ -679,7 +679,7 @@ Partial Class frmReceivableDetails
         '
         Me.btnINdoc.Location = New System.Drawing.Point(1310, 118)
         Me.btnINdoc.Name = "btnINdoc"
-        Me.btnINdoc.Size = New System.Drawing.Size(40, 30)
+        Me.btnINdoc.Size = New System.Drawing.Size(45, 34)
         Me.btnINdoc.TabIndex = 69
         Me.btnINdoc.Text = "..."
         Me.ToolTip1.SetToolTip(Me.btnINdoc, "Choose the document file")

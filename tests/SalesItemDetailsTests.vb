@@ -1,17 +1,5 @@
 Public Class SalesItemDetailsTests
 
-    Private Sub OpenSales(Act As Action(Of frmReceivablesSummary))
-        Ui.When(Of frmReceivablesSummary)(Sub(s)
-                                              Act(s)
-                                              s.btnExit.PerformClick()
-                                          End Sub)
-        Main.btnSales.PerformClick()
-    End Sub
-
-    Private Sub Highlight(s As frmReceivablesSummary, Row As Integer)
-        s.dgvData1.CurrentCell = s.dgvData1.Rows(Row).Cells(1)
-    End Sub
-
     <Fact>
     Sub AddASalesItemForACustomerFromTheList()
         Ui.Run(Sub()
@@ -48,10 +36,16 @@ Public Class SalesItemDetailsTests
                                      End Sub)
                                  s.btnAdd.PerformClick()
                                  Assert.Equal({"Pump"}, Shown(s.dgvData1, 1))
-                                 Highlight(s, 0)
+                                 Highlight(s, "Pump")
                                  Assert.Equal({"Pump", "Acme", "Q-1", "Confirmed", "1,200.00", CStr(New Date(2026, 4, 15)), "First call"},
                                               {s.txtSalesItem.Text, s.txtCust.Text, s.txtQref.Text, s.txtQStatus.Text, s.txtINamt.Text, s.txtPayDueBy.Text, s.Comments})
                                  Assert.True(s.cbxInvoiced.Checked)
+                                 ' The summary's Comments button shows them read-only again
+                                 Ui.When(Of frmHistory)(Sub(h)
+                                                            Assert.Equal({"First call", "True"}, {h.txtHistory.Text, CStr(h.txtHistory.ReadOnly)})
+                                                            h.btnOK.PerformClick()
+                                                        End Sub)
+                                 s.btnComments.PerformClick()
                              End Sub)
                    Dim Item = Query("Select Cust_ID, CompanyID, Credit_term from Receivables").Rows(0)
                    Assert.Equal({Query("Select ID from Customers").Rows(0)(0), CLng(Co), 45L}, {CLng(Item(0)), CLng(Item(1)), CLng(Item(2))})
@@ -65,7 +59,7 @@ Public Class SalesItemDetailsTests
                    AddItem(Co, "Valve")
                    AddItem(Co, "Pump", "Customer", "Acme", "Quotation_reference", "Q-1", "Order_status", "Pending", "Quotation_date", New Date(2026, 2, 3))
                    OpenSales(Sub(s)
-                                 Highlight(s, 0)
+                                 Highlight(s, "Pump")
                                  Ui.When(Of frmReceivableDetails)(Sub(d)
                                                                       Assert.Equal({"Pump", "Acme", "Q-1", "Pending"}, {d.txtSalesItem.Text, d.txtCust.Text, d.txtQref.Text, d.cbxOrderStatus.Text})
                                                                       Assert.Equal(New Date(2026, 2, 3), d.dtpQdate.Value.Date)
@@ -74,10 +68,10 @@ Public Class SalesItemDetailsTests
                                                                       d.btnSave.PerformClick()
                                                                   End Sub)
                                  s.btnViewEdit.PerformClick()
-                                 Highlight(s, 0)
+                                 Highlight(s, "Pump")
                                  Assert.Equal({"Pump", "Q-2", "Confirmed"}, {s.txtSalesItem.Text, s.txtQref.Text, s.txtQStatus.Text})
 
-                                 Highlight(s, 1)
+                                 Highlight(s, "Valve")
                                  Ui.When(Of frmReceivableDetails)(Sub(d)
                                                                       Assert.Equal({"Valve", ""}, {d.txtSalesItem.Text, d.txtQref.Text})
                                                                       d.txtQref.Text = "Q-3"
@@ -101,7 +95,7 @@ Public Class SalesItemDetailsTests
         Ui.Run(Sub()
                    AddItem(AddCompany("Contoso"), "Pump")
                    OpenSales(Sub(s)
-                                 Highlight(s, 0)
+                                 Highlight(s, "Pump")
                                  Assert.Equal("None", s.txtQdoc.Text)
                                  Ui.When(Of frmReceivableDetails)(Sub(d)
                                                                       Ui.Type(Document, "Open")
@@ -110,7 +104,7 @@ Public Class SalesItemDetailsTests
                                                                       d.btnSave.PerformClick()
                                                                   End Sub)
                                  s.btnViewEdit.PerformClick()
-                                 Highlight(s, 0)
+                                 Highlight(s, "Pump")
                                  Assert.Equal("Available", s.txtQdoc.Text)
                                  Ui.Raise(s.txtQdoc, "OnDoubleClick", EventArgs.Empty)
                              End Sub)

@@ -1,24 +1,5 @@
 Public Class SalesItemsTests
 
-    ''' <summary>
-    ''' Opens the sales items from the main window, with the one company there is, and exits them
-    ''' after Act.
-    ''' </summary>
-    Private Sub OpenSales(Act As Action(Of frmReceivablesSummary))
-        Ui.When(Of frmReceivablesSummary)(Sub(s)
-                                              Act(s)
-                                              s.btnExit.PerformClick()
-                                          End Sub)
-        Main.btnSales.PerformClick()
-    End Sub
-
-    ''' <summary>
-    ''' Highlights the listed item, as a click on it does.
-    ''' </summary>
-    Private Sub Highlight(s As frmReceivablesSummary, SalesItem As String)
-        s.dgvData1.CurrentCell = s.dgvData1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = SalesItem).Cells(1)
-    End Sub
-
     <Fact>
     Sub EachStatusFilterListsItsItemsAndTheHighlightedOneIsDetailed()
         Ui.Run(Sub()
