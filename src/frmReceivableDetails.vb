@@ -57,6 +57,8 @@ Public Class frmReceivableDetails
             txtINref.Text = Row(29)
             txtINdoc.Text = Row(30)
             txtINamt.Text = Row(31)
+            ' The credit term comes before the invoice date, whose change recomputes the due date;
+            ' the stored due date is shown after both.
             CreditTerm = Row(40)
             dtpINdate.Value = Row(32)
             cbxInvoiced.Checked = (Row(33) = "Yes")
