@@ -25,10 +25,11 @@ Public Class frmPTMain
             Dim Engine As New SqlCeEngine(PaymentConnectionString)
             Engine.CreateDatabase()
             ' Schema.sql is embedded in the program; its statements end with a semicolon.
-            Dim Schema As String = New IO.StreamReader(GetType(frmPTMain).Assembly.GetManifestResourceStream("PaymentTracker.Schema.sql")).ReadToEnd
-            For Each Statement In Schema.Split(";"c)
-                If Statement.Trim <> "" Then SQL1.ExecQuery(Statement, PaymentConnectionString)
-            Next
+            Using Schema As New IO.StreamReader(GetType(frmPTMain).Assembly.GetManifestResourceStream("PaymentTracker.Schema.sql"))
+                For Each Statement In Schema.ReadToEnd.Split(";"c)
+                    If Statement.Trim <> "" Then SQL1.ExecQuery(Statement, PaymentConnectionString)
+                Next
+            End Using
         End If
     End Sub
 

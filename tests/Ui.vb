@@ -70,7 +70,7 @@ Friend Module Ui
                          Done.Set()
                      End Try
                  End Sub)
-        If Not Done.Wait(TimeSpan.FromSeconds(CDbl(If(Environment.GetEnvironmentVariable("UITIMEOUT"), "120")))) Then Throw New TimeoutException("The UI thread did not finish the test")
+        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not finish the test")
         If Failures.Count > 0 Then
             Dim First = Failures(0)
             Failures.Clear()
@@ -180,7 +180,6 @@ Friend Module Ui
 
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
         Dim Top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If Environment.GetEnvironmentVariable("UIDEBUG") <> "" Then Console.Error.WriteLine(String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & ":" & f.Visible & ":" & f.Modal & ":" & f.DialogResult.ToString())) & " busy=" & Busy & " steps=" & Steps.Count)
         If Top Is Nothing OrElse Busy Then Return
         If Failures.Count = 0 AndAlso Steps.Count > 0 AndAlso Steps.Peek().Key(Top) Then
             Dim Act = Steps.Dequeue().Value
