@@ -103,12 +103,12 @@ ByVal wParam As Integer,
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         ' The filter runs on the grid's bound view, so the grid updates without querying again.
         dtData = dgvData1.DataSource
-        ' If the typed text makes an invalid filter expression, the previous filter stays and the
-        ' count reflects it.
+        ' Quotes are doubled and [ ] * % bracketed, so the typed text is matched as typed.
+        Dim Pattern As String = System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]")
         Try
             'Filter the data with like statement 
-            dtData.DefaultView.RowFilter = "sales_item Like '%" & txtSearch.Text & "%' or customer like '%" & txtSearch.Text & "%' or Quotation_reference Like '%" & txtSearch.Text & "%' or PO_reference Like '%" & txtSearch.Text & "%' or DO_reference Like '%" & txtSearch.Text _
-                                           & "%' or Invoice_reference Like '%" & txtSearch.Text & "%' or Payment_reference Like '%" & txtSearch.Text & "%' or History Like '%" & txtSearch.Text & "%'"
+            dtData.DefaultView.RowFilter = "sales_item Like '%" & Pattern & "%' or customer like '%" & Pattern & "%' or Quotation_reference Like '%" & Pattern & "%' or PO_reference Like '%" & Pattern & "%' or DO_reference Like '%" & Pattern _
+                                           & "%' or Invoice_reference Like '%" & Pattern & "%' or Payment_reference Like '%" & Pattern & "%' or History Like '%" & Pattern & "%'"
         Catch ex As Exception
 
         End Try
@@ -132,7 +132,7 @@ ByVal wParam As Integer,
                 Exit Sub
             Else
                 recordID = CType(cell0, Integer)
-                SalesItem = dgvData1.Rows(e.RowIndex).Cells(1).Value
+                SalesItem = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value)
 
             End If
         Catch ex As Exception
@@ -148,7 +148,7 @@ ByVal wParam As Integer,
                 Exit Sub
             Else
                 recordID = CType(cell0, Integer)
-                SalesItem = dgvData1.Rows(e.RowIndex).Cells(1).Value
+                SalesItem = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value)
 
                 ' Setting DialogResult closes the modal dialog.
                 Me.DialogResult = DialogResult.OK

@@ -24,8 +24,7 @@ Public Class frmCustomers
     Private DGVTemp As New DGVControl
 
     ''' <summary>
-    ''' Set only by clicking or double-clicking cell content, not by keyboard moves, so it can lag
-    ''' behind the current row.
+    ''' Set by clicking or double-clicking cell content, and by Edit to the current row.
     ''' </summary>
     Private Rowlastselected As Integer = 0
 
@@ -46,11 +45,11 @@ Public Class frmCustomers
     End Sub
 
     ''' <summary>
-    ''' Bound to KeyUp. KeyPreview is on, so Delete pressed while typing in the search box also
-    ''' raises the delete prompt.
+    ''' Bound to KeyUp. KeyPreview is on, so this runs for every control; it prompts only while
+    ''' btnDelete is enabled and the search box, where Delete edits the text, does not have the focus.
     ''' </summary>
     Private Sub frmCustomers_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso btnDelete.Enabled AndAlso Not txtSearch.Focused Then
             Dim Ans As DialogResult
             Dim query As String = ""
             ' Only Yes deletes; No and Cancel both leave the record alone.
@@ -126,8 +125,7 @@ Public Class frmCustomers
 
     ''' <summary>
     ''' Fills the detail boxes by column position, so the Customers column order must stay ID, name,
-    ''' address, three name/e-mail/phone groups, then terms. Errors are ignored, and boxes after a
-    ''' failing cell keep their old text.
+    ''' address, three name/e-mail/phone groups, then terms. A null cell shows as an empty box.
     ''' </summary>
     Private Sub dgvData1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData1.CellEnter
         Try
@@ -144,24 +142,24 @@ Public Class frmCustomers
                 query = "Select * from Customers where ID = " & recordID
 
                 ' Used by both delete prompts.
-                CustName = dgvData1.Rows(e.RowIndex).Cells(1).Value 'Cust name for confirmation message
+                CustName = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value) 'Cust name for confirmation message
 
-                txtName.Text = dgvData1.Rows(e.RowIndex).Cells(1).Value
-                txtAddress.Text = dgvData1.Rows(e.RowIndex).Cells(2).Value
+                txtName.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value)
+                txtAddress.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(2).Value)
 
-                txtName1.Text = dgvData1.Rows(e.RowIndex).Cells(3).Value
-                txtEmail1.Text = dgvData1.Rows(e.RowIndex).Cells(4).Value
-                txtPhone1.Text = dgvData1.Rows(e.RowIndex).Cells(5).Value
+                txtName1.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(3).Value)
+                txtEmail1.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(4).Value)
+                txtPhone1.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(5).Value)
 
-                txtName2.Text = dgvData1.Rows(e.RowIndex).Cells(6).Value
-                txtEmail2.Text = dgvData1.Rows(e.RowIndex).Cells(7).Value
-                txtPhone2.Text = dgvData1.Rows(e.RowIndex).Cells(8).Value
+                txtName2.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(6).Value)
+                txtEmail2.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(7).Value)
+                txtPhone2.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(8).Value)
 
-                txtName3.Text = dgvData1.Rows(e.RowIndex).Cells(9).Value
-                txtEmail3.Text = dgvData1.Rows(e.RowIndex).Cells(10).Value
-                txtPhone3.Text = dgvData1.Rows(e.RowIndex).Cells(11).Value
+                txtName3.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(9).Value)
+                txtEmail3.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(10).Value)
+                txtPhone3.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(11).Value)
 
-                txtTerms.Text = dgvData1.Rows(e.RowIndex).Cells(12).Value
+                txtTerms.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(12).Value)
 
             End If
         Catch ex As Exception
@@ -186,6 +184,7 @@ Public Class frmCustomers
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
 
         Dim result As DialogResult
+        Rowlastselected = dgvData1.CurrentCellAddress.Y
 
         result = frmEditCustomer.ShowDialog(Me)
 
@@ -242,9 +241,9 @@ Public Class frmCustomers
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         dtData = dgvData1.DataSource
         Try
-            ' Quotes are doubled for the filter literal, so O'Brien becomes 'O''Brien'. Filter
-            ' text the DataView rejects is ignored, leaving the previous filter in place.
-            dtData.DefaultView.RowFilter = "Customer_name Like '%" & txtSearch.Text.Replace("'", "''") & "%'"
+            ' Quotes are doubled for the filter literal, so O'Brien becomes 'O''Brien', and
+            ' [ ] * % are bracketed so they match as typed.
+            dtData.DefaultView.RowFilter = "Customer_name Like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
         Catch ex As Exception
 
         End Try

@@ -30,17 +30,17 @@ Public Class frmEditCustomer
             DGV1.LoadGrid(dgvData1, SQL1)
 
             ' Add data from selected Customer profile row on CustomerOverview datagrid
-            txtName.Text = CType(dgvData1.Item(1, 0).Value, String)
-            txtAddress.Text = CType(dgvData1.Item(2, 0).Value, String)
-            txtName1.Text = CType(dgvData1.Item(3, 0).Value, String)
-            txtEmail1.Text = CType(dgvData1.Item(4, 0).Value, String)
-            txtPhone1.Text = CType(dgvData1.Item(5, 0).Value, String)
-            txtName2.Text = CType(dgvData1.Item(6, 0).Value, String)
-            txtEmail2.Text = CType(dgvData1.Item(7, 0).Value, String)
-            txtPhone2.Text = CType(dgvData1.Item(8, 0).Value, String)
-            txtName3.Text = CType(dgvData1.Item(9, 0).Value, String)
-            txtEmail3.Text = CType(dgvData1.Item(10, 0).Value, String)
-            txtPhone3.Text = CType(dgvData1.Item(11, 0).Value, String)
+            txtName.Text = Convert.ToString(dgvData1.Item(1, 0).Value)
+            txtAddress.Text = Convert.ToString(dgvData1.Item(2, 0).Value)
+            txtName1.Text = Convert.ToString(dgvData1.Item(3, 0).Value)
+            txtEmail1.Text = Convert.ToString(dgvData1.Item(4, 0).Value)
+            txtPhone1.Text = Convert.ToString(dgvData1.Item(5, 0).Value)
+            txtName2.Text = Convert.ToString(dgvData1.Item(6, 0).Value)
+            txtEmail2.Text = Convert.ToString(dgvData1.Item(7, 0).Value)
+            txtPhone2.Text = Convert.ToString(dgvData1.Item(8, 0).Value)
+            txtName3.Text = Convert.ToString(dgvData1.Item(9, 0).Value)
+            txtEmail3.Text = Convert.ToString(dgvData1.Item(10, 0).Value)
+            txtPhone3.Text = Convert.ToString(dgvData1.Item(11, 0).Value)
             ' The stored term must convert to an integer, because it seeds TermsBuffer right after
             ' this.
             txtTerms.Text = CType(dgvData1.Item(12, 0).Value, String)
@@ -85,6 +85,9 @@ Public Class frmEditCustomer
         If txtName.TextLength = 0 Then
             MsgBox("Customer name cannot be empty.")
             txtName.Focus()
+        ElseIf SQL1.RecordCount = 0 Then
+            ' The customer was deleted before this form loaded, so there is no row to update
+            MsgBox("This customer no longer exists.")
         Else
             UpdateDataOnTable()
             ' When the form is shown modally, setting DialogResult closes it and returns OK to the

@@ -23,6 +23,7 @@ Public Class frmListCustomers
     Dim Name3 As String
     Dim Email3 As String
     Dim Phone3 As String
+    Dim CreditTerm As Integer
 
 #Region "Actions"
 
@@ -64,8 +65,7 @@ Public Class frmListCustomers
     End Sub
 
     ''' <summary>
-    ''' Caches the entered row for Select. The credit term, though, goes straight to the details
-    ''' screen here, so it changes even if the dialog is cancelled.
+    ''' Caches the entered row, credit term included, for Select.
     ''' </summary>
     Private Sub dgvData1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData1.CellEnter
 
@@ -76,22 +76,22 @@ Public Class frmListCustomers
             If IsDBNull(A) Then
 
             Else
-                ' CInt or CStr on a null cell throws; the Catch then shows the empty-list text,
-                ' and fields set before the failing column keep their new values.
+                ' A null text cell becomes an empty string. CInt on a null term throws; the Catch
+                ' then shows the empty-list text, and the fields set before it keep their new values.
                 CustID = CInt(dgvData1.Rows(e.RowIndex).Cells(0).Value)
-                Cust = CStr(dgvData1.Rows(e.RowIndex).Cells(1).Value)
-                Address = CStr(dgvData1.Rows(e.RowIndex).Cells(2).Value)
-                Name1 = CStr(dgvData1.Rows(e.RowIndex).Cells(3).Value)
-                Email1 = CStr(dgvData1.Rows(e.RowIndex).Cells(4).Value)
-                Phone1 = CStr(dgvData1.Rows(e.RowIndex).Cells(5).Value)
-                Name2 = CStr(dgvData1.Rows(e.RowIndex).Cells(6).Value)
-                Email2 = CStr(dgvData1.Rows(e.RowIndex).Cells(7).Value)
-                Phone2 = CStr(dgvData1.Rows(e.RowIndex).Cells(8).Value)
-                Name3 = CStr(dgvData1.Rows(e.RowIndex).Cells(9).Value)
-                Email3 = CStr(dgvData1.Rows(e.RowIndex).Cells(10).Value)
-                Phone3 = CStr(dgvData1.Rows(e.RowIndex).Cells(11).Value)
-                frmReceivableDetails.CreditTerm = CInt(dgvData1.Rows(e.RowIndex).Cells(12).Value)
-                Label1.Text = CStr(dgvData1.Rows(e.RowIndex).Cells(1).Value)
+                Cust = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value)
+                Address = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(2).Value)
+                Name1 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(3).Value)
+                Email1 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(4).Value)
+                Phone1 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(5).Value)
+                Name2 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(6).Value)
+                Email2 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(7).Value)
+                Phone2 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(8).Value)
+                Name3 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(9).Value)
+                Email3 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(10).Value)
+                Phone3 = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(11).Value)
+                CreditTerm = CInt(dgvData1.Rows(e.RowIndex).Cells(12).Value)
+                Label1.Text = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value)
 
             End If
         Catch ex As Exception
@@ -106,7 +106,8 @@ Public Class frmListCustomers
     End Sub
 
     ''' <summary>
-    ''' Copies the cached row; if no row was entered, Cust_ID becomes 0 and the boxes become empty.
+    ''' Copies the cached row; if no row was entered, Cust_ID and the term become 0 and the boxes
+    ''' become empty.
     ''' </summary>
     Private Sub PopulateCustDetails()
         frmReceivableDetails.Cust_ID = CustID
@@ -121,6 +122,7 @@ Public Class frmListCustomers
         frmReceivableDetails.txtName3.Text = Name3
         frmReceivableDetails.txtEmail3.Text = Email3
         frmReceivableDetails.txtPhone3.Text = Phone3
+        frmReceivableDetails.CreditTerm = CreditTerm
 
     End Sub
 

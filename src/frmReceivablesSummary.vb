@@ -176,6 +176,7 @@ Public Class frmReceivablesSummary
     ''' row index can then be past the end, and the empty Catch leaves nothing selected.
     ''' </summary>
     Private Sub btnViewEdit_Click(sender As Object, e As EventArgs) Handles btnViewEdit.Click
+        RowLastSelected = dgvData1.CurrentCellAddress.Y
         EditMode = True
         Dim Result As DialogResult = frmReceivableDetails.ShowDialog(Me)
         If Result = DialogResult.OK Then
@@ -191,8 +192,7 @@ Public Class frmReceivablesSummary
     End Sub
 
     ''' <summary>
-    ''' Only clicks on cell content record the row. Keyboard moves and clicks on empty cell space do
-    ''' not.
+    ''' Clicks on cell content record the row, and View/Edit records the current row.
     ''' </summary>
     Private Sub dgvData1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData1.CellContentClick
         RowLastSelected = e.RowIndex
@@ -337,11 +337,12 @@ Public Class frmReceivablesSummary
         End Try
     End Sub
     ''' <summary>
-    ''' KeyPreview is on, so this runs when Delete is released in any control on the form, the
-    ''' search box included. It acts on the key-up, not the key-down.
+    ''' KeyPreview is on, so this runs when Delete is released in any control on the form. It acts
+    ''' on the key-up, not the key-down, and only while btnDelete is enabled and the search box,
+    ''' where Delete edits the text, does not have the focus.
     ''' </summary>
     Private Sub frmReceivablesSummary_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso btnDelete.Enabled AndAlso Not txtSearch.Focused Then
             ' MsgBoxResult.Yes and DialogResult.Yes are both 6, so the comparison holds. No and
             ' Cancel both leave the item alone.
             Dim result As DialogResult = MsgBox("Delete sales item """ & txtSalesItem.Text & """ of customer """ & txtCust.Text & """ ?", MsgBoxStyle.YesNoCancel, "XY Sales Invoice Tracker")
@@ -424,10 +425,9 @@ Public Class frmReceivablesSummary
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         dtData = dgvData1.DataSource
         Try
-            ' Single quotes are doubled so the text stays inside the filter's string literal.
-            ' DataView LIKE also treats * and % as wildcards. Input the expression parser rejects
-            ' keeps the previous filter.
-            dtData.DefaultView.RowFilter = "Sales_item Like '%" & txtSearch.Text.Replace("'", "''") & "%'"
+            ' Single quotes are doubled so the text stays inside the filter's string literal, and
+            ' [ ] * % are bracketed so DataView LIKE matches them as typed.
+            dtData.DefaultView.RowFilter = "Sales_item Like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
         Catch ex As Exception
 
         End Try

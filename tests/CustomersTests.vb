@@ -21,7 +21,7 @@ Public Class CustomersTests
         Ui.Run(Sub()
                    AddCustomer("Zenith")
                    AddCustomer("Acme", "Credit_term", 45)
-                   AddCustomer("Bolt")
+                   AddCustomer("Bolt", "Email1", DBNull.Value)
                    OpenCustomers(Sub(c)
                                      Assert.Equal({"Acme", "Bolt", "Zenith"}, Shown(c.dgvData1, 1))
                                      c.txtSearch.Text = "OL"
@@ -31,6 +31,15 @@ Public Class CustomersTests
                                      c.dgvData1.CurrentCell = c.dgvData1.Rows(0).Cells(1)
                                      Assert.Equal({"Acme", "Acme Address", "Acme Name1", "Acme Email1", "Acme Phone1", "Acme Name2", "Acme Email2", "Acme Phone2",
                                                    "Acme Name3", "Acme Email3", "Acme Phone3", "45"}, Details(c))
+                                     ' Bolt has no first e-mail
+                                     c.dgvData1.CurrentCell = c.dgvData1.Rows(1).Cells(1)
+                                     Assert.Equal({"Bolt", "Bolt Address", "Bolt Name1", "", "Bolt Phone1", "Bolt Name2", "Bolt Email2", "Bolt Phone2",
+                                                   "Bolt Name3", "Bolt Email3", "Bolt Phone3", "30"}, Details(c))
+                                     Ui.When(Of frmEditCustomer)(Sub(f)
+                                                                     Assert.Equal({"Bolt", "", "Bolt Phone1"}, {f.txtName.Text, f.txtEmail1.Text, f.txtPhone1.Text})
+                                                                     f.btnCancel.PerformClick()
+                                                                 End Sub)
+                                     c.btnEdit.PerformClick()
                                  End Sub)
                End Sub)
     End Sub
@@ -97,6 +106,16 @@ Public Class CustomersTests
                                      Assert.Equal({"Acme Ltd"}, Shown(c.dgvData1, 1))
                                      c.dgvData1.CurrentCell = c.dgvData1.Rows(0).Cells(1)
                                      Assert.Equal({"Acme Ltd", "Acme Address", "60"}, {c.txtName.Text, c.txtAddress.Text, c.txtTerms.Text})
+
+                                     ' A customer deleted meanwhile is reported, not saved
+                                     Call New SQLControl().ExecQuery("Delete from Customers", Main.PaymentConnectionString)
+                                     Ui.When(Of frmEditCustomer)(Sub(f)
+                                                                     Ui.Answer("OK")
+                                                                     f.btnSave.PerformClick()
+                                                                     f.btnCancel.PerformClick()
+                                                                 End Sub)
+                                     c.btnEdit.PerformClick()
+                                     Assert.Equal("This customer no longer exists.", Ui.Messages.Last())
                                  End Sub)
                End Sub)
     End Sub
@@ -122,6 +141,8 @@ Public Class CustomersTests
                                      Ui.Answer("Yes")
                                      Ui.Raise(c, "OnKeyUp", New KeyEventArgs(Keys.Delete))
                                      Assert.False(c.btnDelete.Enabled)
+                                     ' With nothing listed, the Delete key offers nothing to delete
+                                     Ui.Raise(c, "OnKeyUp", New KeyEventArgs(Keys.Delete))
                                  End Sub)
                    Assert.Equal(0, Query("Select * from Customers").Rows.Count)
                    Assert.Equal("Delete ""Acme"". Are you sure?", Ui.Messages(1))

@@ -5,12 +5,29 @@ Public Class SalesItemDetailsTests
         Ui.Run(Sub()
                    Dim Co = AddCompany("Contoso")
                    AddCustomer("Acme", "Credit_term", 45)
+                   AddCustomer("Bolt", "Email2", DBNull.Value, "Credit_term", 10)
                    OpenSales(Sub(s)
                                  Ui.When(Of frmReceivableDetails)(
                                      Sub(d)
                                          Ui.Answer("OK")
                                          d.btnSave.PerformClick()
                                          Assert.Equal({"Sales item cannot be empty."}, Ui.Messages)
+
+                                         ' Browsing the list and cancelling keeps no customer and no term
+                                         Ui.When(Of frmListCustomers)(Sub(l)
+                                                                          l.dgvData1.CurrentCell = l.dgvData1.Rows(1).Cells(1)
+                                                                          l.btnCancel.PerformClick()
+                                                                      End Sub)
+                                         d.btnCustomer.PerformClick()
+                                         Assert.Equal({"", CStr(d.dtpINdate.Value.Date)}, {d.txtCust.Text, CStr(d.dtpPayDueBy.Value.Date)})
+
+                                         ' Bolt has no second e-mail
+                                         Ui.When(Of frmListCustomers)(Sub(l)
+                                                                          l.dgvData1.CurrentCell = l.dgvData1.Rows(1).Cells(1)
+                                                                          l.btnSelect.PerformClick()
+                                                                      End Sub)
+                                         d.btnCustomer.PerformClick()
+                                         Assert.Equal({"Bolt", "", "Bolt Phone2"}, {d.txtCust.Text, d.txtEmail2.Text, d.txtPhone2.Text})
 
                                          Ui.When(Of frmListCustomers)(Sub(l)
                                                                           l.dgvData1.CurrentCell = l.dgvData1.Rows(0).Cells(1)

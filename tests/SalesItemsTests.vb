@@ -74,6 +74,10 @@ Public Class SalesItemsTests
                    AddItem(Co, "Pump", "Customer", "Acme")
                    AddItem(Co, "Valve")
                    OpenSales(Sub(s)
+                                 ' With nothing listed, the Delete key offers nothing to delete
+                                 s.cbxSalesStatus.SelectedIndex = 3
+                                 Ui.Raise(s, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+                                 s.cbxSalesStatus.SelectedIndex = 0
                                  Highlight(s, "Pump")
                                  Ui.Answer("No")
                                  s.btnDelete.PerformClick()
