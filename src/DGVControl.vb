@@ -39,6 +39,14 @@ Public Class DGVControl
         Next
     End Sub
 
+    ''' <summary>
+    ''' Text for a RowFilter LIKE literal that matches Text as typed: quotes are doubled and [ ] * %
+    ''' bracketed, so O'Brien 50% becomes O''Brien 50[%].
+    ''' </summary>
+    Public Shared Function LikeText(Text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(Text.Replace("'", "''"), "[\[\]*%]", "[$0]")
+    End Function
+
 #Region "Show Grid Columns"
 
 #Region "Public Sub GridColumnShow(ByRef Grid As DataGridView, Col1 As Integer, Col2 As Integer)"

@@ -104,7 +104,7 @@ ByVal wParam As Integer,
         ' The filter runs on the grid's bound view, so the grid updates without querying again.
         dtData = dgvData1.DataSource
         ' Quotes are doubled and [ ] * % bracketed, so the typed text is matched as typed.
-        Dim Pattern As String = System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]")
+        Dim Pattern As String = DGVControl.LikeText(txtSearch.Text)
         Try
             'Filter the data with like statement 
             dtData.DefaultView.RowFilter = "sales_item Like '%" & Pattern & "%' or customer like '%" & Pattern & "%' or Quotation_reference Like '%" & Pattern & "%' or PO_reference Like '%" & Pattern & "%' or DO_reference Like '%" & Pattern _

@@ -243,7 +243,7 @@ Public Class frmCustomers
         Try
             ' Quotes are doubled for the filter literal, so O'Brien becomes 'O''Brien', and
             ' [ ] * % are bracketed so they match as typed.
-            dtData.DefaultView.RowFilter = "Customer_name Like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
+            dtData.DefaultView.RowFilter = "Customer_name Like '%" & DGVControl.LikeText(txtSearch.Text) & "%'"
         Catch ex As Exception
 
         End Try

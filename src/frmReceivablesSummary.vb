@@ -427,7 +427,7 @@ Public Class frmReceivablesSummary
         Try
             ' Single quotes are doubled so the text stays inside the filter's string literal, and
             ' [ ] * % are bracketed so DataView LIKE matches them as typed.
-            dtData.DefaultView.RowFilter = "Sales_item Like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
+            dtData.DefaultView.RowFilter = "Sales_item Like '%" & DGVControl.LikeText(txtSearch.Text) & "%'"
         Catch ex As Exception
 
         End Try
