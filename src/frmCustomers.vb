@@ -48,7 +48,7 @@ Public Class frmCustomers
     ''' Bound to KeyUp. KeyPreview is on, so this runs for every control; it prompts only while
     ''' btnDelete is enabled and the search box, where Delete edits the text, does not have the focus.
     ''' </summary>
-    Private Sub frmCustomers_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCustomers_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Delete AndAlso btnDelete.Enabled AndAlso Not txtSearch.Focused Then
             Dim Ans As DialogResult
             Dim query As String = ""

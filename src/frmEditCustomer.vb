@@ -16,7 +16,7 @@ Public Class frmEditCustomer
     ''' </summary>
     Private TermsBuffer As Integer             ' used to check that entered value in this control is valid
 
-    Private Sub EditCustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmEditCustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' frmCustomers.recordID must already hold the selected customer's ID when this form loads;
         ' with no matching row the fields stay empty.

@@ -70,10 +70,10 @@ Public Class frmListCustomers
     Private Sub dgvData1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData1.CellEnter
 
         Try
-            Dim A As Object
-            A = dgvData1.Rows(e.RowIndex).Cells(0).Value
+            Dim tempID As Object
+            tempID = dgvData1.Rows(e.RowIndex).Cells(0).Value
             ' A null id leaves the previously cached row in place.
-            If IsDBNull(A) Then
+            If IsDBNull(tempID) Then
 
             Else
                 ' A null text cell becomes an empty string. CInt on a null term throws; the Catch
@@ -100,7 +100,7 @@ Public Class frmListCustomers
 
     End Sub
 
-    Private Sub btnSelect_Click_1(sender As Object, e As EventArgs) Handles btnSelect.Click
+    Private Sub btnSelect_Click(sender As Object, e As EventArgs) Handles btnSelect.Click
         PopulateCustDetails()
         Close()
     End Sub

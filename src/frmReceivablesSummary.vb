@@ -219,15 +219,15 @@ Public Class frmReceivablesSummary
     ''' four document paths in step with the highlighted row.
     ''' </summary>
     Private Sub dgvData1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData1.CellEnter
-        Dim Confirm_Order_by_Date As Object
+        Dim tempID As Object
         Try
-            Confirm_Order_by_Date = dgvData1.Rows(e.RowIndex).Cells(0).Value
+            tempID = dgvData1.Rows(e.RowIndex).Cells(0).Value
             ' A row without an ID leaves the panel and recordID showing the previous item.
-            If IsDBNull(Confirm_Order_by_Date) Then
+            If IsDBNull(tempID) Then
                 Exit Sub
             End If
 
-            recordID = Confirm_Order_by_Date
+            recordID = tempID
             ' Display sales item detail for this row
             txtSalesPerson.Text = dgvData1.Rows(e.RowIndex).Cells(14).Value     ' Sales_Person
             txtSalesItem.Text = dgvData1.Rows(e.RowIndex).Cells(1).Value    'Sales Item
@@ -341,7 +341,7 @@ Public Class frmReceivablesSummary
     ''' on the key-up, not the key-down, and only while btnDelete is enabled and the search box,
     ''' where Delete edits the text, does not have the focus.
     ''' </summary>
-    Private Sub frmReceivablesSummary_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmReceivablesSummary_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Delete AndAlso btnDelete.Enabled AndAlso Not txtSearch.Focused Then
             ' MsgBoxResult.Yes and DialogResult.Yes are both 6, so the comparison holds. No and
             ' Cancel both leave the item alone.
