@@ -86,7 +86,6 @@ ByVal wParam As Integer,
             point.X = Me.Location.X + (e.X - MouseDownX)
             point.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = point
-            point = Nothing
         End If
     End Sub
 

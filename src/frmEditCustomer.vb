@@ -128,7 +128,7 @@ Public Class frmEditCustomer
         Dim OutValue As Integer
 
         If Int32.TryParse(txtTerms.Text, OutValue) Then
-            TermsBuffer = CInt(txtTerms.Text)
+            TermsBuffer = OutValue
         Else
             ' Error trap if user inputs a incorrect number
             ' ============================================
@@ -158,7 +158,6 @@ Public Class frmEditCustomer
             temp.X = Me.Location.X + (e.X - MouseDownX)
             temp.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
     Private Sub frmEditCustomer_MouseUp(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp

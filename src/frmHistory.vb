@@ -64,7 +64,6 @@ Public Class frmHistory
             temp.X += e.X - MouseDownX
             temp.Y += e.Y - MouseDownY
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 

@@ -149,7 +149,6 @@ Public Class frmListCustomers
             temp.X += e.X - MouseDownX
             temp.Y += e.Y - MouseDownY
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 

@@ -461,14 +461,13 @@ Public Class frmReceivablesSummary
     End Sub
 
     Private Sub frmReceivablesSummary_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
-        If ((IsFormBeingDragged) = True) Then
+        If IsFormBeingDragged Then
             Dim pos As New Point
             ' Moves the form by the mouse's offset from the press point. The press point is kept
             ' fixed relative to the form, so the form follows the cursor.
-            pos.X = (Me.Location.X + (e.X) - (MouseDownX))
-            pos.Y = (Me.Location.Y + (e.Y) - (MouseDownY))
+            pos.X = Me.Location.X + (e.X - MouseDownX)
+            pos.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = pos
-            pos = Nothing
         End If
     End Sub
     Private Sub frmReceivablesSummary_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp

@@ -78,7 +78,6 @@ Public Class frmSelectCompany
             point.X = Me.Location.X + (e.X - MouseDownX)
             point.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = point
-            point = Nothing
         End If
     End Sub
 
