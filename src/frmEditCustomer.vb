@@ -29,7 +29,7 @@ Public Class frmEditCustomer
             ' match the Customers column order and the indexes written back in UpdateDataOnTable.
             DGV1.LoadGrid(dgvData1, SQL1)
 
-            ' Add data from selected Customer profile row on CustomerOverview datagrid
+            ' Add data from the selected customer's row
             txtName.Text = Convert.ToString(dgvData1.Item(1, 0).Value)
             txtAddress.Text = Convert.ToString(dgvData1.Item(2, 0).Value)
             txtName1.Text = Convert.ToString(dgvData1.Item(3, 0).Value)

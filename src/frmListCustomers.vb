@@ -2,7 +2,7 @@ Public Class frmListCustomers
 
     ' ==============================================================================================================================
     ' Form to list all customers on master table.
-    ' The purpose of this form is utility in form, which are nearly identical.
+    ' frmReceivableDetails opens it to pick the customer of a sales item.
     ' ==============================================================================================================================
 
     ' For form drag
