@@ -137,10 +137,6 @@ Public Class frmCustomers
 
                 recordID = CType(tempID, Integer)
 
-                Dim query As String
-
-                query = "Select * from Customers where ID = " & recordID
-
                 ' Used by both delete prompts.
                 CustName = Convert.ToString(dgvData1.Rows(e.RowIndex).Cells(1).Value) 'Cust name for confirmation message
 
