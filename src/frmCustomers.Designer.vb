@@ -56,6 +56,7 @@ Partial Class frmCustomers
         '
         'dgvData1
         '
+        Me.dgvData1.AllowUserToAddRows = False
         Me.dgvData1.AllowUserToResizeRows = False
         Me.dgvData1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgvData1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

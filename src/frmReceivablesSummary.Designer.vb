@@ -104,6 +104,7 @@ Partial Class frmReceivablesSummary
         '
         'dgvData1
         '
+        Me.dgvData1.AllowUserToAddRows = False
         Me.dgvData1.AllowUserToResizeRows = False
         Me.dgvData1.Anchor = System.Windows.Forms.AnchorStyles.None
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -28,6 +28,11 @@ Public Class CustomersTests
                                      Assert.Equal({"Bolt"}, Shown(c.dgvData1, 1))
                                      c.btnClear.PerformClick()
                                      Assert.Equal({"Acme", "Bolt", "Zenith"}, Shown(c.dgvData1, 1))
+                                     ' A search that finds nothing, then Clear, lists every customer again
+                                     c.txtSearch.Text = "o'"
+                                     Assert.Empty(Shown(c.dgvData1, 1))
+                                     c.btnClear.PerformClick()
+                                     Assert.Equal({"Acme", "Bolt", "Zenith"}, Shown(c.dgvData1, 1))
                                      c.dgvData1.CurrentCell = c.dgvData1.Rows(0).Cells(1)
                                      Assert.Equal({"Acme", "Acme Address", "Acme Name1", "Acme Email1", "Acme Phone1", "Acme Name2", "Acme Email2", "Acme Phone2",
                                                    "Acme Name3", "Acme Email3", "Acme Phone3", "45"}, Details(c))

@@ -38,6 +38,12 @@ Public Class SalesItemsTests
                                  s.btnClear.PerformClick()
                                  Assert.Equal("", s.txtSearch.Text)
                                  Assert.Equal("10/10 items", s.lblRecordCount.Text)
+                                 ' A search that finds nothing, then X, lists every item again
+                                 s.txtSearch.Text = "zzz"
+                                 Assert.Equal("0/10 items", s.lblRecordCount.Text)
+                                 s.btnClear.PerformClick()
+                                 Assert.Equal(Expected(11), Shown(s.dgvData1, 1))
+                                 Assert.Equal("10/10 items", s.lblRecordCount.Text)
                              End Sub)
                End Sub)
     End Sub
